@@ -1,5 +1,6 @@
 using System;
 using System.ComponentModel;
+using System.Data;
 using System.Drawing;
 using System.IO;
 using System.Windows.Forms;
@@ -30,6 +31,9 @@ namespace Rename
 		private string File;
 		private int ItemID;
 		private string ItemProperty;
+		// Settings that Inf_Form shows and keeps in ReName.xml; row 0 holds the dialog's defaults
+		// and stays new, so that loading the file can delete it.
+		internal DataSet xxx = new DataSet();
 
 		public Form1()
 		{
@@ -37,6 +41,12 @@ namespace Rename
 			// ItemID is set before InitializeComponent so the value is present when the form
 			// loads.
 			ItemID = 25;
+			DataTable table = xxx.Tables.Add("TABLE");
+			foreach (string column in new[] { "CB_AutoSave", "CB_folder", "path", "RB_rewriting" })
+			{
+				table.Columns.Add(column);
+			}
+			table.Rows.Add("0", "0", "?????", "2");
 			//この呼び出しは、Windows フォーム デザイナで必要です。			
 			InitializeComponent();
 		}
@@ -54,6 +64,8 @@ namespace Rename
 			if (strFolderName.Length > 1)
 			{
 				files = Directory.GetFiles(strFolderName, "*.jpg");
+				// Mono gives the files in no set order; they are listed by name, as Windows lists them.
+				Array.Sort(files);
 				for (i = 0; i <= files.Length - 1; i++)
 				{
 					strFullFileName = files[i];
@@ -268,7 +280,7 @@ namespace Rename
 				// parts, e.g. "IMG_0001_" + "20210304_150607_" + "park" + " day1" gives
 				// "IMG_0001_20210304_150607_park day1.jpg".
 				strAddFileName = strAddFileName1 + strAddFileName2 + strAddFileName3 + strAddFileName4 + strAddFileName5;
-				strNewFile = strFolderName + "\\" + strAddFileName + ".jpg";
+				strNewFile = Path.Combine(strFolderName, strAddFileName + ".jpg");
 				// The rename goes ahead only when the target name is free and the source still
 				// exists; otherwise the duplicate-name message is shown.
 				if (!System.IO.File.Exists(strNewFile) & System.IO.File.Exists(strOldFile))
@@ -301,6 +313,8 @@ namespace Rename
 
 					// The renamed entry is taken out and appended at the end, so the next file
 					// slides into the same index and stays current.
+					// Mono raises SelectedIndexChanged before RemoveAt takes a selected entry out.
+					ListBox1.Items[intFileNo] = strNewFile;
 					ListBox1.Items.RemoveAt(intFileNo);
 					ListBox1.Items.Add(strNewFile);
 
@@ -414,7 +428,7 @@ namespace Rename
 
 				// Marking prefixes 【不要】 to the file name in the same folder; the restore button
 				// removes every occurrence of that marker from the full path.
-				strNewFile = strFolderName + "\\【不要】" + strFileName;
+				strNewFile = Path.Combine(strFolderName, "【不要】" + strFileName);
 
 				if (!System.IO.File.Exists(strNewFile) & System.IO.File.Exists(strOldFile))
 				{
@@ -441,6 +455,8 @@ namespace Rename
 					My.MyProject.Computer.FileSystem.MoveFile(strOldFile, strNewFile, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing);
 
 					intFileNoDummy = intFileNo;
+					// Mono raises SelectedIndexChanged before RemoveAt takes a selected entry out.
+					ListBox1.Items[intFileNo] = strNewFile;
 					ListBox1.Items.RemoveAt(intFileNo);
 
 					intFileNo = intFileNoDummy;
@@ -504,6 +520,8 @@ namespace Rename
 					My.MyProject.Computer.FileSystem.MoveFile(strOldFile, strNewFile, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing);
 
 					intFileNoDummy = intFileNo;
+					// Mono raises SelectedIndexChanged before RemoveAt takes a selected entry out.
+					ListBox1.Items[intFileNo] = strNewFile;
 					ListBox1.Items.RemoveAt(intFileNo);
 
 					intFileNo = intFileNoDummy;

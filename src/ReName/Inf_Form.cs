@@ -3,6 +3,7 @@ using System.Data;
 using System.Windows.Forms;
 using System.IO;
 using Microsoft.VisualBasic.Compatibility.VB6;
+using Main_Form = Rename.Form1;
 
 namespace ReName
 {
