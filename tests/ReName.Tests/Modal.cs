@@ -41,6 +41,11 @@ namespace ReName.Tests
             return texts;
         }
 
+        public static void DoubleClick(Control control)
+        {
+            typeof(Control).GetMethod("OnDoubleClick", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(control, new object[] { EventArgs.Empty });
+        }
+
         public static Control Find(Form form, string name)
         {
             return form.Controls.Find(name, true).Single();
