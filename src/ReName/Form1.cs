@@ -313,7 +313,8 @@ namespace Rename
 
 					// The renamed entry is taken out and appended at the end, so the next file
 					// slides into the same index and stays current.
-					// Mono raises SelectedIndexChanged before RemoveAt takes a selected entry out.
+					// Mono raises SelectedIndexChanged before RemoveAt takes a selected entry out, so the
+					// entry first names the moved file, which the handler can still open.
 					ListBox1.Items[intFileNo] = strNewFile;
 					ListBox1.Items.RemoveAt(intFileNo);
 					ListBox1.Items.Add(strNewFile);
@@ -455,7 +456,8 @@ namespace Rename
 					My.MyProject.Computer.FileSystem.MoveFile(strOldFile, strNewFile, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing);
 
 					intFileNoDummy = intFileNo;
-					// Mono raises SelectedIndexChanged before RemoveAt takes a selected entry out.
+					// Mono raises SelectedIndexChanged before RemoveAt takes a selected entry out, so the
+					// entry first names the moved file, which the handler can still open.
 					ListBox1.Items[intFileNo] = strNewFile;
 					ListBox1.Items.RemoveAt(intFileNo);
 
@@ -520,7 +522,8 @@ namespace Rename
 					My.MyProject.Computer.FileSystem.MoveFile(strOldFile, strNewFile, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing);
 
 					intFileNoDummy = intFileNo;
-					// Mono raises SelectedIndexChanged before RemoveAt takes a selected entry out.
+					// Mono raises SelectedIndexChanged before RemoveAt takes a selected entry out, so the
+					// entry first names the moved file, which the handler can still open.
 					ListBox1.Items[intFileNo] = strNewFile;
 					ListBox1.Items.RemoveAt(intFileNo);
 

@@ -3,8 +3,8 @@ using System.Windows.Forms;
 
 namespace Rename.My
 {
-	// Stands in for the My namespace that Visual Basic would generate; Form1 moves files through
-	// MyProject.Computer.FileSystem.
+	// The part of Visual Basic's My namespace that this program uses: Form1 moves files through
+	// MyProject.Computer.FileSystem. Main starts the program with Form1.
 	internal static class MyProject
 	{
 		internal static readonly Microsoft.VisualBasic.Devices.Computer Computer = new Microsoft.VisualBasic.Devices.Computer();
