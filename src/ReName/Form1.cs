@@ -63,7 +63,8 @@ namespace Rename
 			// A path of one character or less is treated as no folder and leaves the list empty.
 			if (strFolderName.Length > 1)
 			{
-				files = Directory.GetFiles(strFolderName, "*.jpg");
+				// Windows matches "*.jpg" in any case, Mono only in lower case: the extension is compared here.
+				files = Array.FindAll(Directory.GetFiles(strFolderName), file => string.Equals(Path.GetExtension(file), ".jpg", StringComparison.OrdinalIgnoreCase));
 				// Mono gives the files in no set order; they are listed by name, as Windows lists them.
 				Array.Sort(files);
 				for (i = 0; i <= files.Length - 1; i++)

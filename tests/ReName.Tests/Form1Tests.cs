@@ -43,9 +43,10 @@ namespace ReName.Tests
         public void ChoosingAFolderListsItsPhotosAndShowsTheFirst()
         {
             string dir = NewFolder();
+            File.Move(Path.Combine(dir, "IMG_0002.jpg"), Path.Combine(dir, "IMG_0002.JPG"));
             using (var form = Open(dir))
             {
-                Assert.Equal(new[] { "IMG_0001.jpg", "IMG_0002.jpg", "IMG_0003.jpg" }, form.ListBox1.Items.Cast<string>().Select(Path.GetFileName));
+                Assert.Equal(new[] { "IMG_0001.jpg", "IMG_0002.JPG", "IMG_0003.jpg" }, form.ListBox1.Items.Cast<string>().Select(Path.GetFileName));
                 Assert.Equal("3", form.Label4.Text);
                 Assert.Equal("現在のファイル名:" + Path.Combine(dir, "IMG_0001.jpg"), form.Label1.Text);
                 Assert.Equal("IMG_0001", form.TextBox1.Text);
