@@ -18,9 +18,9 @@ Public Class Form1
 
             For Each alt As String In Liste
 
-                neuename = alt.Replace(".pnx", ".png")
-                ' If a file with the new name already exists, Move throws, the loop stops, and
-                ' files moved so far keep their new names.
+                neuename = System.IO.Path.ChangeExtension(alt, ".png")
+                ' If a file with the new name already exists, Move throws, the loop stops, files
+                ' moved so far keep their new names, and the error is shown.
                 System.IO.File.Move(alt, neuename)
                 anzahl = anzahl + 1
 
@@ -41,7 +41,7 @@ Public Class Form1
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -62,7 +62,7 @@ Public Class Form1
 
             For Each alt As String In Liste
 
-                neuerName = alt.Replace(".png", ".pnx")
+                neuerName = System.IO.Path.ChangeExtension(alt, ".pnx")
                 System.IO.File.Move(alt, neuerName)
                 anzahl = anzahl + 1
 
@@ -81,7 +81,7 @@ Public Class Form1
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -1,8 +1,8 @@
 Public Class Form1Tests
 
-    ' A new folder holding the named empty files.
+    ' A new folder holding the named empty files; its own name holds both extensions.
     Private Shared Function NewFolder(ParamArray names As String()) As String
-        Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName(), "Bilder.pnx.png")).FullName
         For Each name In names
             File.WriteAllText(Path.Combine(dir, name), "")
         Next
@@ -46,6 +46,11 @@ Public Class Form1Tests
 
             Assert.Equal({"Es wurden 2 Dateien umbenannt!"}, Modal.Run(Sub() form.Button2.PerformClick()))
             Assert.Equal({"a.pnx", "b.pnx", "c.txt"}, Names(dir))
+
+            ' A taken name stops the renaming with the error.
+            File.WriteAllText(Path.Combine(dir, "a.png"), "")
+            Assert.Contains("already exists", Modal.Run(Sub() form.Button1.PerformClick()).Single())
+            Assert.Contains("already exists", Modal.Run(Sub() form.Button2.PerformClick()).Single())
         End Using
     End Sub
 
