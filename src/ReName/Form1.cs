@@ -32,7 +32,7 @@ namespace Rename
 		private int ItemID;
 		private string ItemProperty;
 		// Settings that Inf_Form shows and keeps in ReName.xml; row 0 holds the dialog's defaults
-		// and stays new, so that loading the file can delete it.
+		// until loading the file takes it out.
 		internal DataSet xxx = new DataSet();
 
 		public Form1()
@@ -55,6 +55,8 @@ namespace Rename
 
 		{
 			ListBox1.Items.Clear();
+			// The count stays 0 when the loop below finds no JPEG files.
+			Label4.Text = "0";
 			ListBox1.Visible = false;
 			ListBox1.HorizontalScrollbar = true;
 			string[] files;
@@ -72,8 +74,8 @@ namespace Rename
 					strFullFileName = files[i];
 
 					ListBox1.Items.Add(strFullFileName);
-					// The count and index are set inside the loop, so with no JPEG files Label4
-					// keeps its previous text and intFileNo is not reset.
+					// The count and index are set inside the loop, so with no JPEG files intFileNo
+					// is not reset.
 					intFileCount = files.Length;
 					Label4.Text = Conversions.ToString(intFileCount);
 
@@ -86,15 +88,23 @@ namespace Rename
 		public void Pictureq(int intFileNo)
 		{
 			strFullFileName = "";
+			// An empty list, from a folder with no JPEG files, has nothing to show.
+			if (ListBox1.Items.Count == 0)
+			{
+				return;
+			}
 			strFullFileName = Conversions.ToString(this.ListBox1.Items[intFileNo]);
 
 			PictureBox1.Visible = false;
 			PictureBox2.Visible = false;
 
+			// The image shown before is released, so that it holds its file open no longer.
+			PictureBox1.Image?.Dispose();
 			PictureBox1.Image = System.Drawing.Image.FromFile(strFullFileName); //指定したパスの画像を表示する
 
 			if (!CheckBox5.Checked)
 			{
+				PictureBox2.Image?.Dispose();
 				// A preview of the following file exists only while intFileNo + 2 does not exceed
 				// the count, e.g. with 5 files index 3 previews index 4 and index 4 shows none.
 				if (Conversions.ToDouble(Label4.Text) >= intFileNo + 2)
@@ -127,6 +137,8 @@ namespace Rename
 
 			int i;
 			var props = objDiag.PropertyItems;
+			// A photo with no valid capture date shows none.
+			TextBox2.Text = "";
 
 			for (i = 0; i <= props.Length - 1; i++)
 			{
@@ -141,9 +153,12 @@ namespace Rename
 
 					DateTime aTime;
 
-					// ParseExact throws on a date that does not match this pattern, so a malformed
-					// tag stops the whole display; the parsed value itself is not used further.
-					aTime = DateTime.ParseExact(strDate, "yyyy:MM:dd HH:mm:ss", null);
+					// A date that does not match this pattern, blank or malformed, is skipped; the
+					// parsed value itself is not used further.
+					if (!DateTime.TryParseExact(strDate, "yyyy:MM:dd HH:mm:ss", null, System.Globalization.DateTimeStyles.None, out aTime))
+					{
+						continue;
+					}
 
 					// Picks fixed 1-based positions out of the EXIF text, e.g. "2021:03:04
 					// 15:06:07" becomes "20210304_150607".
@@ -202,8 +217,7 @@ namespace Rename
 				Openq(strFolderName);
 
 				intListboxFlag = 1;
-				// Pictureq reads ListBox1.Items[intFileNo], which throws when the chosen folder
-				// held no JPEG files.
+				// Pictureq shows nothing when the chosen folder held no JPEG files.
 				Pictureq(intFileNo);
 			}
 		}
@@ -322,7 +336,7 @@ namespace Rename
 
 					// Label4 holds the file count from the last listing, not the current list
 					// length; when the current index is the last one, the index returns to 0
-					// without redrawing.
+					// and the first file is shown.
 					if (Conversions.ToDouble(Label4.Text) > intFileNo + 1)
 					{
 						Pictureq(intFileNo);
@@ -330,6 +344,7 @@ namespace Rename
 					else
 					{
 						intFileNo = 0;
+						Pictureq(intFileNo);
 					}
 				}
 				else
@@ -472,6 +487,7 @@ namespace Rename
 					else
 					{
 						intFileNo = 0;
+						Pictureq(intFileNo);
 					}
 				}
 				else
@@ -538,6 +554,7 @@ namespace Rename
 					else
 					{
 						intFileNo = 0;
+						Pictureq(intFileNo);
 					}
 				}
 				else

@@ -80,9 +80,9 @@ namespace ReName
             if (File.Exists("ReName.xml") == true)
             {
                 vvv.ReadXml("ReName.xml");
-                // Row 0 is marked for deletion so the rows read from the file come first; every
-                // other method reads row 0 of "TABLE".
-                vvv.Tables["TABLE"].Rows[0].Delete();
+                // Row 0 is taken out so the rows read from the file come first; every other
+                // method reads row 0 of "TABLE".
+                vvv.Tables["TABLE"].Rows.RemoveAt(0);
 
                 Form_Initialize();
 
@@ -163,7 +163,15 @@ namespace ReName
                 // The drive is set before the folder so that the folder list is on the matching
                 // drive.
                 this.driveListBox1.Drive = vvv.Tables["TABLE"].Rows[0]["path"].ToString();
-                this.dirListBox1.Path = vvv.Tables["TABLE"].Rows[0]["path"].ToString();
+                try
+                {
+                    this.dirListBox1.Path = vvv.Tables["TABLE"].Rows[0]["path"].ToString();
+                }
+                catch (Exception ex)
+                {
+                    // The kept folder may be gone since.
+                    MessageBox.Show(ex.Message);
+                }
             }
             else
             {

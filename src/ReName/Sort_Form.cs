@@ -68,9 +68,7 @@ namespace ReName
             {
                 string s = listBox1.SelectedItem.ToString();
                 listBox2.Items.Add(s);
-                // Remove deletes the first equal string, so with duplicate names a different copy
-                // may be removed than the one selected.
-                listBox1.Items.Remove(s);
+                listBox1.Items.RemoveAt(listBox1.SelectedIndex);
             }
         }
 
@@ -80,7 +78,7 @@ namespace ReName
             {
                 string s = listBox2.SelectedItem.ToString();
                 listBox1.Items.Add(s);
-                listBox2.Items.Remove(s);
+                listBox2.Items.RemoveAt(listBox2.SelectedIndex);
             }
         }
 
@@ -113,7 +111,7 @@ namespace ReName
                 listBox1.SelectedIndex = listBox1.Items.Count - 1;
                 string s = listBox1.SelectedItem.ToString();
                 listBox2.Items.Add(s);
-                listBox1.Items.Remove(s);
+                listBox1.Items.RemoveAt(listBox1.SelectedIndex);
             }
         }
     }

@@ -2,6 +2,7 @@ using System.Drawing;
 using System.Drawing.Imaging;
 using System.IO;
 using System.Linq;
+using System.Text;
 using System.Windows.Forms;
 using Xunit;
 
@@ -54,17 +55,31 @@ namespace ReName.Tests
                 Assert.NotNull(form.PictureBox1.Image);
                 Assert.NotNull(form.PictureBox2.Image);
             }
+
+            // A folder with no photos lists none, and 次へ shows none.
+            using (var form = Open(Directory.CreateDirectory(Path.Combine(dir, "empty")).FullName))
+            {
+                Assert.Empty(form.ListBox1.Items);
+                Assert.Equal("0", form.Label4.Text);
+                form.Button3.PerformClick();
+            }
         }
 
         [Fact]
         public void NextWrapsAfterTheLastAndPreviousStopsAtTheFirst()
         {
-            using (var form = Open(NewFolder()))
+            // IMG_0002.jpg has a blank capture date.
+            string dir = NewFolder();
+            byte[] photo = File.ReadAllBytes("IMG_exif.jpg");
+            Encoding.ASCII.GetBytes("    :  :     :  :  ").CopyTo(photo, Encoding.ASCII.GetString(photo).IndexOf("2021:03:04 15:06:07"));
+            File.WriteAllBytes(Path.Combine(dir, "IMG_0002.jpg"), photo);
+            using (var form = Open(dir))
             {
                 form.Button4.PerformClick();
                 Assert.Equal("IMG_0001", form.TextBox1.Text);
                 form.Button3.PerformClick();
                 Assert.Equal("IMG_0002", form.TextBox1.Text);
+                Assert.Equal("", form.TextBox2.Text);
                 form.Button3.PerformClick();
                 Assert.Equal("IMG_0003", form.TextBox1.Text);
                 Assert.Null(form.PictureBox2.Image);

@@ -85,6 +85,16 @@ namespace ReName.Tests
                 Assert.True(Find<RadioButton>(form, "RB_textbox").Checked);
                 Assert.Equal(desktop, Find<DirListBox>(form, "dirListBox1").Path);
             }
+
+            // A kept folder that is gone since is named, and the rest is still read.
+            Directory.Delete(desktop, true);
+            using (Inf_Form form = Open())
+            {
+                var messages = Modal.Run(() => Find<Button>(form, "BTN_load").PerformClick());
+                Assert.Contains(desktop, messages.First());
+                Assert.Equal("設定ファイルを読込ました。", messages.Last());
+                Assert.True(Find<RadioButton>(form, "RB_textbox").Checked);
+            }
         }
 
         [Fact]
