@@ -33,7 +33,7 @@ namespace Rename
 		private string ItemProperty;
 		// Settings that Inf_Form shows and keeps in ReName.xml; row 0 holds the dialog's defaults
 		// until loading the file takes it out.
-		internal DataSet xxx = new DataSet();
+		internal DataSet settings = new DataSet();
 
 		public Form1()
 		{
@@ -41,7 +41,7 @@ namespace Rename
 			// ItemID is set before InitializeComponent so the value is present when the form
 			// loads.
 			ItemID = 25;
-			DataTable table = xxx.Tables.Add("TABLE");
+			DataTable table = settings.Tables.Add("TABLE");
 			foreach (string column in new[] { "CB_AutoSave", "CB_folder", "path", "RB_rewriting" })
 			{
 				table.Columns.Add(column);

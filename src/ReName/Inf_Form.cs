@@ -14,7 +14,7 @@ namespace ReName
         /// pressed, so the array must hold at least one element.
         /// </summary>
         string[] DtPath;
-        DataSet vvv;
+        DataSet settings;
         Main_Form form1Instance;
 
         public Inf_Form(string[] path)
@@ -33,7 +33,7 @@ namespace ReName
         {
             // The DataSet is shared with the main form, not copied here, so edits made in this
             // dialog are seen there too; Main_Form must be set before the dialog loads.
-            this.vvv = form1Instance.xxx;
+            this.settings = form1Instance.settings;
 
             // 設定ファイルの存在
             if (File.Exists("ReName.xml") == true)
@@ -79,10 +79,10 @@ namespace ReName
             // 設定ファイルの確認
             if (File.Exists("ReName.xml") == true)
             {
-                vvv.ReadXml("ReName.xml");
+                settings.ReadXml("ReName.xml");
                 // Row 0 is taken out so the rows read from the file come first; every other
                 // method reads row 0 of "TABLE".
-                vvv.Tables["TABLE"].Rows.RemoveAt(0);
+                settings.Tables["TABLE"].Rows.RemoveAt(0);
 
                 Form_Initialize();
 
@@ -105,23 +105,23 @@ namespace ReName
             // 共通
             if (CB_AutoSave.Checked == true)
             {
-                vvv.Tables["TABLE"].Rows[0]["CB_AutoSave"] = "1";
+                settings.Tables["TABLE"].Rows[0]["CB_AutoSave"] = "1";
             }
             else
             {
-                vvv.Tables["TABLE"].Rows[0]["CB_AutoSave"] = "0";
+                settings.Tables["TABLE"].Rows[0]["CB_AutoSave"] = "0";
             }
             if (CB_folder.Checked == true)
             {
-                vvv.Tables["TABLE"].Rows[0]["CB_folder"] = "1";
-                vvv.Tables["TABLE"].Rows[0]["path"] = dirListBox1.Path;
+                settings.Tables["TABLE"].Rows[0]["CB_folder"] = "1";
+                settings.Tables["TABLE"].Rows[0]["path"] = dirListBox1.Path;
             }
             else
             {
-                vvv.Tables["TABLE"].Rows[0]["CB_folder"] = "0";
+                settings.Tables["TABLE"].Rows[0]["CB_folder"] = "0";
                 // When the start folder is not kept, a fixed placeholder is written to "path"; it
                 // is only read back when CB_folder is "1".
-                vvv.Tables["TABLE"].Rows[0]["path"] = "?????";
+                settings.Tables["TABLE"].Rows[0]["path"] = "?????";
             }
 
             // 変更後
@@ -129,26 +129,26 @@ namespace ReName
             {
                 // Stored codes are "0" for check states only, "1" to keep TextBox contents as
                 // well, and "2" to keep nothing; Form_Initialize reads the same codes back.
-                vvv.Tables["TABLE"].Rows[0]["RB_rewriting"] = "0";
+                settings.Tables["TABLE"].Rows[0]["RB_rewriting"] = "0";
             }
             else if (RB_textbox.Checked == true)
             {
-                vvv.Tables["TABLE"].Rows[0]["RB_rewriting"] = "1";
+                settings.Tables["TABLE"].Rows[0]["RB_rewriting"] = "1";
             }
             else
             {
-                vvv.Tables["TABLE"].Rows[0]["RB_rewriting"] = "2";
+                settings.Tables["TABLE"].Rows[0]["RB_rewriting"] = "2";
             }
 
             // 設定ファイルの保存
-            vvv.WriteXml("ReName.xml");
+            settings.WriteXml("ReName.xml");
             MessageBox.Show("設定ファイルを保存しました", "ReName", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
         }
 
         // フォームの初期化
         private void Form_Initialize()
         {
-            if (vvv.Tables["TABLE"].Rows[0]["CB_AutoSave"].ToString() == "1")
+            if (settings.Tables["TABLE"].Rows[0]["CB_AutoSave"].ToString() == "1")
             {
                 CB_AutoSave.Checked = true;
             }
@@ -157,15 +157,15 @@ namespace ReName
                 CB_AutoSave.Checked = false;
             }
 
-            if (vvv.Tables["TABLE"].Rows[0]["CB_folder"].ToString() == "1")
+            if (settings.Tables["TABLE"].Rows[0]["CB_folder"].ToString() == "1")
             {
                 CB_folder.Checked = true;
                 // The drive is set before the folder so that the folder list is on the matching
                 // drive.
-                this.driveListBox1.Drive = vvv.Tables["TABLE"].Rows[0]["path"].ToString();
+                this.driveListBox1.Drive = settings.Tables["TABLE"].Rows[0]["path"].ToString();
                 try
                 {
-                    this.dirListBox1.Path = vvv.Tables["TABLE"].Rows[0]["path"].ToString();
+                    this.dirListBox1.Path = settings.Tables["TABLE"].Rows[0]["path"].ToString();
                 }
                 catch (Exception ex)
                 {
@@ -178,7 +178,7 @@ namespace ReName
                 CB_folder.Checked = false;
             }
 
-            switch (vvv.Tables["TABLE"].Rows[0]["RB_rewriting"].ToString())
+            switch (settings.Tables["TABLE"].Rows[0]["RB_rewriting"].ToString())
             {
                 case "0":
                     RB_chek.Checked = true;
