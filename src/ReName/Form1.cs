@@ -302,28 +302,22 @@ namespace Rename
 				{
 					// Both preview images hold the source file open, so they are disposed before
 					// MoveFile, or the move fails on a locked file.
-					PictureBox PicBxImg = PictureBox1;
-					if (PicBxImg.Image != null)
+					if (PictureBox1.Image != null)
 					{
-						PicBxImg.Image.Dispose();
-						PicBxImg.Image = null;
+						PictureBox1.Image.Dispose();
+						PictureBox1.Image = null;
 					}
-					PicBxImg = null;
 
-					PictureBox PicBxImg1 = PictureBox2;
-					if (PicBxImg1.Image != null)
+					if (PictureBox2.Image != null)
 					{
-						PicBxImg1.Image.Dispose();
-						PicBxImg1.Image = null;
+						PictureBox2.Image.Dispose();
+						PictureBox2.Image = null;
 					}
-					PicBxImg1 = null;
 
 					// Forces collection so any remaining handles on the image files are released
 					// before the move.
 					GC.Collect();
 
-					strOldFile = strOldFile;
-					strNewFile = strNewFile;
 					My.MyProject.Computer.FileSystem.MoveFile(strOldFile, strNewFile, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing);
 
 					// The renamed entry is taken out and appended at the end, so the next file
@@ -449,21 +443,17 @@ namespace Rename
 
 				if (!System.IO.File.Exists(strNewFile) & System.IO.File.Exists(strOldFile))
 				{
-					PictureBox PicBxImg = PictureBox1;
-					if (PicBxImg.Image != null)
+					if (PictureBox1.Image != null)
 					{
-						PicBxImg.Image.Dispose();
-						PicBxImg.Image = null;
+						PictureBox1.Image.Dispose();
+						PictureBox1.Image = null;
 					}
-					PicBxImg = null;
 
-					PictureBox PicBxImg1 = PictureBox2;
-					if (PicBxImg1.Image != null)
+					if (PictureBox2.Image != null)
 					{
-						PicBxImg1.Image.Dispose();
-						PicBxImg1.Image = null;
+						PictureBox2.Image.Dispose();
+						PictureBox2.Image = null;
 					}
-					PicBxImg1 = null;
 
 					GC.Collect();
 
@@ -524,13 +514,11 @@ namespace Rename
 
 				if (!System.IO.File.Exists(strNewFile) & System.IO.File.Exists(strOldFile))
 				{
-					PictureBox PicBxImg = PictureBox1;
-					if (PicBxImg.Image != null)
+					if (PictureBox1.Image != null)
 					{
-						PicBxImg.Image.Dispose();
-						PicBxImg.Image = null;
+						PictureBox1.Image.Dispose();
+						PictureBox1.Image = null;
 					}
-					PicBxImg = null;
 
 					// Only the main image is released here, so a preview showing the same file can
 					// still hold it open.
